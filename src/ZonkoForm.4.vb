@@ -25,11 +25,6 @@ Partial Public Class ZonkoForm
 #End Region
 
 #Region " DLL Functions "
-    ''' <summary>
-    ''' Flag &amp;H1 plays asynchronously and &amp;H8 loops the sound. Any new PlaySound call
-    ''' replaces the sound that is playing, and a null name stops it.
-    ''' </summary>
-    Private Declare Function PlaySound Lib "winmm.dll" Alias "PlaySoundA" (ByVal lpszName As String, ByVal hModule As Integer, ByVal dwFlags As Integer) As Long
 #End Region
 
 

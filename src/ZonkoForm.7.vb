@@ -4,6 +4,9 @@ Option Explicit On
 Partial Public Class ZonkoForm
     Inherits System.Windows.Forms.Form
 
+    ' The blank label means the upper bonus is still undecided.
+    Private Const NO_BONUS As String = ""
+
     ''' <summary>
     ''' Shared Click handler for all thirteen category labels. Select Case True runs the first
     ''' branch whose "sender Is" test holds, matching by object identity, so each label reaches only
