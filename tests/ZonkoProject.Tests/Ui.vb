@@ -131,7 +131,7 @@ Friend Module Ui
     End Function
 
     ''' <summary>Closes a form whether or not a game is on.</summary>
-    Public Sub Dispose(frm As Form)
+    Public Sub CloseGame(frm As Form)
         Ctl(Of Label)(frm, "TotalLabel").Visible = False
         frm.Close()
     End Sub
