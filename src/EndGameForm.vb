@@ -98,7 +98,7 @@ Public Class EndGameForm
             ' index.
             Array.Copy(shrTotalScore, shrHighestScore, shrNumberOfPlayers)
             Array.Sort(shrHighestScore)
-            For intCounter = 0 To shrNumberOfPlayers
+            For intCounter = 0 To shrNumberOfPlayers - 1
                 ' Ties all match the top value, so several players can be bolded as joint winners.
                 If shrTotalScore(intCounter) = shrHighestScore(9) Then
                     Select Case intCounter
