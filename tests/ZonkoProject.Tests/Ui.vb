@@ -14,11 +14,14 @@ Friend Module Ui
 
     ''' <summary>Answers the next modal dialogs that open, one action each, in order.</summary>
     Public Sub Answer(ParamArray answers() As Action(Of Form))
+        mqueAnswers.Clear()
         For Each act In answers
             mqueAnswers.Enqueue(act)
         Next
         mfrmLastAnswered = Nothing
+        ' A timer ticks on the thread that starts it: restart it on this test's thread.
         If mtmrAnswer Is Nothing Then mtmrAnswer = New Timer With {.Interval = 50}
+        mtmrAnswer.Stop()
         mtmrAnswer.Start()
     End Sub
 
@@ -28,15 +31,24 @@ Friend Module Ui
         End Get
     End Property
 
+    ''' <summary>Dialogs that opened with no answer left; they are cancelled so that no test hangs.</summary>
+    Public ReadOnly Unexpected As New List(Of String)
+
     Private Sub mtmrAnswer_Tick(sender As Object, e As EventArgs) Handles mtmrAnswer.Tick
         Dim frmTop As Form = Nothing
         For Each frm As Form In Application.OpenForms
             If frm.Modal AndAlso frm.Visible Then frmTop = frm
         Next
-        If frmTop Is Nothing OrElse frmTop Is mfrmLastAnswered OrElse mqueAnswers.Count = 0 Then Return
+        If frmTop Is Nothing OrElse frmTop Is mfrmLastAnswered Then Return
         mfrmLastAnswered = frmTop
-        mqueAnswers.Dequeue()(frmTop)
-        If mqueAnswers.Count = 0 Then mtmrAnswer.Stop()
+        If mqueAnswers.Count = 0 Then
+            Unexpected.Add(frmTop.Text)
+            frmTop.DialogResult = DialogResult.Cancel
+            Return
+        End If
+        ' Run the answer outside this tick, so that a dialog it opens can be answered in turn.
+        Dim act = mqueAnswers.Dequeue()
+        frmTop.BeginInvoke(Sub() act(frmTop))
     End Sub
 
     ''' <summary>An answer that closes a message box with the given button.</summary>
@@ -50,7 +62,10 @@ Friend Module Ui
     ''' <summary>An answer that types into a dialog's box and presses its OK button.</summary>
     Public Function Enter(box As String, text As String) As Action(Of Form)
         Return Sub(frm)
-                   frm.Controls(box).Text = text
+                   ' Typing into a NumericUpDown goes to its inner text box.
+                   Dim ctlBox = frm.Controls(box)
+                   Dim ctlTyped = If(ctlBox.Controls.OfType(Of TextBox)().FirstOrDefault(), ctlBox)
+                   ctlTyped.Text = text
                    CType(frm.Controls("OKButton"), Button).PerformClick()
                End Sub
     End Function
@@ -109,6 +124,22 @@ Friend Module Ui
         Dim tmr = Field(Of Timer)(frm, "_DiceRollTimer")
         WaitFor(Function() Not tmr.Enabled)
     End Sub
+
+    ''' <summary>Rolls, then scores the roll as if the dice had come up as given.</summary>
+    Public Sub RollAs(frm As Form, ParamArray dice() As Short)
+        Roll(frm)
+        SetField(frm, "mshrDieValue", dice)
+        SetField(frm, "mshrRollNumber", 2S)
+        Invoke(frm, "AfterRolling")
+    End Sub
+
+    Public ReadOnly Categories As String() = {"Ones", "Twos", "Threes", "Fours", "Fives", "Sixes", "ThreeKind",
+        "FourKind", "FullHouse", "SmallStraight", "LargeStraight", "Zonko", "Chance"}
+
+    ''' <summary>The thirteen category score boxes, in card order.</summary>
+    Public Function Scores(frm As Form) As String
+        Return String.Join(",", Categories.Select(Function(c) Ctl(Of Label)(frm, c & "ScoreLabel").Text))
+    End Function
 
     ''' <summary>Picks a menu item by its caption path, such as "&File", "&New Game".</summary>
     Public Sub Menu(frm As Form, ParamArray path() As String)
