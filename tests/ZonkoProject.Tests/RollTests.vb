@@ -50,8 +50,7 @@ Public Class RollTests
     Public Sub AZonkoAfterAScoredZonkoEarnsTheBonusAndTheFaceBoxDecidesTheJoker()
         Using frm = NewGame("Ann")
             Dim strCard = Field(Of String(,))(frm, "mstrPlayerScore")
-            Ctl(Of Label)(frm, "ZonkoScoreLabel").Text = "50"
-            strCard(0, 12) = "50"
+            Filled(frm, "Zonko", 12, "50")
             Roll(frm)
             Dim lblBonus = Ctl(Of Label)(frm, "ZonkoBonusScoreLabel")
             Dim lblTotal = Ctl(Of Label)(frm, "TotalScoreLabel")

@@ -32,13 +32,11 @@ Public Class TurnTests
     <Fact>
     Public Sub ChoosingACategoryPreviewsTheTotalAndSettlesTheUpperBonus()
         Using frm = NewGame("Ann")
-            Dim strCard = Field(Of String(,))(frm, "mstrPlayerScore")
             Dim strUpper = {"3", "6", "9", "12", "15"}
             For i = 0 To 4
-                strCard(0, i) = strUpper(i)
-                Ctl(Of Label)(frm, Categories(i) & "ScoreLabel").Text = strUpper(i)
+                Filled(frm, Categories(i), i, strUpper(i))
             Next
-            strCard(0, 15) = "45"
+            Field(Of String(,))(frm, "mstrPlayerScore")(0, 15) = "45"
             Dim lblBonus = Ctl(Of Label)(frm, "BonusScoreLabel")
             Dim lblTotal = Ctl(Of Label)(frm, "TotalScoreLabel")
             Dim rdbSixes = Ctl(Of RadioButton)(frm, "SixesRadioButton")
@@ -63,12 +61,9 @@ Public Class TurnTests
     <Fact>
     Public Sub AZonkoBonusAddsAHundredToThePickAndAClosedCategoryIgnoresItsLabel()
         Using frm = NewGame("Ann")
-            Dim strCard = Field(Of String(,))(frm, "mstrPlayerScore")
-            Ctl(Of Label)(frm, "ZonkoScoreLabel").Text = "50"
-            strCard(0, 12) = "50"
-            strCard(0, 3) = "12"
-            Ctl(Of Label)(frm, "FoursScoreLabel").Text = "12"
-            strCard(0, 15) = "62"
+            Filled(frm, "Zonko", 12, "50")
+            Filled(frm, "Fours", 3, "12")
+            Field(Of String(,))(frm, "mstrPlayerScore")(0, 15) = "62"
             Dim lblTotal = Ctl(Of Label)(frm, "TotalScoreLabel")
 
             RollAs(frm, 4, 4, 4, 4, 4)

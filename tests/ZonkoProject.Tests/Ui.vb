@@ -31,9 +31,6 @@ Friend Module Ui
         End Get
     End Property
 
-    ''' <summary>Dialogs that opened with no answer left; they are cancelled so that no test hangs.</summary>
-    Public ReadOnly Unexpected As New List(Of String)
-
     Private Sub mtmrAnswer_Tick(sender As Object, e As EventArgs) Handles mtmrAnswer.Tick
         Dim frmTop As Form = Nothing
         For Each frm As Form In Application.OpenForms
@@ -42,7 +39,7 @@ Friend Module Ui
         If frmTop Is Nothing OrElse frmTop Is mfrmLastAnswered Then Return
         mfrmLastAnswered = frmTop
         If mqueAnswers.Count = 0 Then
-            Unexpected.Add(frmTop.Text)
+            ' A dialog with no answer left is cancelled, so that no test hangs.
             frmTop.DialogResult = DialogResult.Cancel
             Return
         End If
@@ -140,6 +137,12 @@ Friend Module Ui
     Public Function Scores(frm As Form) As String
         Return String.Join(",", Categories.Select(Function(c) Ctl(Of Label)(frm, c & "ScoreLabel").Text))
     End Function
+
+    ''' <summary>Fills the current player's box as an earlier turn leaves it: on the card and on its label.</summary>
+    Public Sub Filled(frm As Form, category As String, column As Integer, score As String)
+        Field(Of String(,))(frm, "mstrPlayerScore")(0, column) = score
+        Ctl(Of Label)(frm, category & "ScoreLabel").Text = score
+    End Sub
 
     ''' <summary>Picks a menu item by its caption path, such as "&File", "&New Game".</summary>
     Public Sub Menu(frm As Form, ParamArray path() As String)
