@@ -77,6 +77,7 @@ Partial Public Class ZonkoForm
 
             'assign the number of players selected to the SharedClass variable
             SharedClass.shrNumberOfPlayers = CShort(Val(objPlayerNumberForm.PlayerNumberNumericUpDown.Text))
+            objPlayerNumberForm.Dispose()
 
             'loop through each player
             For intLoopCounter1 = 0 To 9
@@ -94,6 +95,7 @@ Partial Public Class ZonkoForm
 
                 'assign the new players name to the SharedClass variable
                 SharedClass.strPlayerName(SharedClass.shrPlayerNumber - 1) = objGetNameForm.NameTextBox.Text
+                objGetNameForm.Dispose()
             Next SharedClass.shrPlayerNumber
 
             'loop through each player
