@@ -60,15 +60,17 @@ Public Class RollTests
             Assert.Equal("100", lblBonus.Text)
             Assert.Equal("100", lblTotal.Text)
 
-            ' With the Fours box filled the Zonko is a joker in every lower box.
+            ' With the Fours box filled the Zonko is a joker in every lower box. A second Zonko
+            ' roll in the same turn starts again from the card: the turn earns one bonus.
             strCard(0, 3) = "12"
-            Assert.Equal("0,0,0,20,0,0,20,20,25,30,40,50,20", ScoreOf(frm, 4, 4, 4, 4, 4))
-            Assert.Equal("200", lblBonus.Text)
+            RollAs(frm, 4, 4, 4, 4, 4)
+            Assert.Equal("0,0,0,20,0,0,20,20,25,30,40,50,20", Scores(frm))
+            Assert.Equal({"100", "100"}, {lblBonus.Text, lblTotal.Text})
 
             ' A Zonko box scored 0 earns no bonus.
             Ctl(Of Label)(frm, "ZonkoScoreLabel").Text = "0"
             ScoreOf(frm, 4, 4, 4, 4, 4)
-            Assert.Equal("200", lblBonus.Text)
+            Assert.Equal("100", lblBonus.Text)
             Assert.False(Field(Of Boolean)(frm, "mblnGotZonkoBonus"))
         End Using
     End Sub
