@@ -23,9 +23,7 @@ Public Class RollTests
 
     ''' <summary>The score boxes after the dice come up as given: the card from Ones to Chance.</summary>
     Private Shared Function ScoreOf(frm As Form, ParamArray dice() As Short) As String
-        SetField(frm, "mshrDieValue", dice)
-        SetField(frm, "mshrRollNumber", 2S)
-        Invoke(frm, "AfterRolling")
+        ScoreAs(frm, dice)
         Return Scores(frm)
     End Function
 

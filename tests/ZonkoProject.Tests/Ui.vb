@@ -125,6 +125,11 @@ Friend Module Ui
     ''' <summary>Rolls, then scores the roll as if the dice had come up as given.</summary>
     Public Sub RollAs(frm As Form, ParamArray dice() As Short)
         Roll(frm)
+        ScoreAs(frm, dice)
+    End Sub
+
+    ''' <summary>Scores the dice as given, as the end of a roll does, without rolling.</summary>
+    Public Sub ScoreAs(frm As Form, ParamArray dice() As Short)
         SetField(frm, "mshrDieValue", dice)
         SetField(frm, "mshrRollNumber", 2S)
         Invoke(frm, "AfterRolling")
