@@ -15,7 +15,7 @@ Public Class GetNameForm
     ''' </summary>
     Private Sub OKButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OKButton.Click
 
-        Dim shrCounter As Integer
+        Dim intCounter As Integer
         Dim blnValidName As Boolean
 
         blnValidName = True
@@ -27,10 +27,10 @@ Public Class GetNameForm
         End If
 
         'Check names to see that two players don't have the same name
-        For shrCounter = 1 To SharedClass.shrNumberOfPlayers
+        For intCounter = 1 To SharedClass.shrNumberOfPlayers
             ' Slots are zero-based, and blank slots belong to unnamed players, so they never count
             ' as a duplicate.
-            If SharedClass.strPlayerName(shrCounter - 1) = NameTextBox.Text And SharedClass.strPlayerName(shrCounter - 1) <> "" Then
+            If SharedClass.strPlayerName(intCounter - 1) = NameTextBox.Text And SharedClass.strPlayerName(intCounter - 1) <> "" Then
                 MessageBox.Show("Two players cannot have the same name.", "Name Entry", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 NameTextBox.SelectAll()
                 NameTextBox.Focus()

@@ -18,7 +18,7 @@ Partial Public Class ZonkoForm
     ''' the bonus text. The Zonko branch is the one enabled branch that never adds the 100 points
     ''' for mblnGotZonkoBonus.
     ''' </summary>
-    Private Sub Labels(ByVal sender As Object, ByVal e As System.EventArgs) _
+    Private Sub Label_Click(ByVal sender As Object, ByVal e As System.EventArgs) _
     Handles OnesLabel.Click, TwosLabel.Click, ThreesLabel.Click, FoursLabel.Click, _
     FivesLabel.Click, SixesLabel.Click, _
     ThreeKindLabel.Click, FourKindLabel.Click, FullHouseLabel.Click, SmallStraightLabel.Click, _

@@ -39,7 +39,7 @@ Partial Public Class ZonkoForm
         'varible to ditermine if user wants to start a new game
         Dim blnNewGame As Boolean
         'used to store the results of the message box
-        Dim lngResult As Integer
+        Dim intResult As Integer
         'used as a for-next counter
         Dim intLoopCounter1 As Integer
         'used to reference the current contol
@@ -50,9 +50,9 @@ Partial Public Class ZonkoForm
         'check the current total to see if a game is in progress
         If TotalLabel.Visible = True Then
             'present the user with a message box to confirm
-            lngResult = MessageBox.Show("Are you sure you want to start a new game?", "Zonko", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
+            intResult = MessageBox.Show("Are you sure you want to start a new game?", "Zonko", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
             'check to see if the user clicked yes to start a new game
-            If lngResult = DialogResult.Yes Then
+            If intResult = DialogResult.Yes Then
                 'set the flag
                 blnNewGame = True
 

@@ -20,7 +20,7 @@ Partial Public Class ZonkoForm
 
         ' Shared accumulator for every category. The Ones block never resets it and relies on the
         ' local starting at 0. Every later block resets it before use.
-        Dim shrTempRollNumber As Integer
+        Dim intScore As Integer
         Dim I As Integer
 
         'Checks the roll number of the current roll
@@ -106,20 +106,20 @@ Partial Public Class ZonkoForm
 
         End Select
 
-        'Copies the values from the mshrDieValue array to the array shrTempDieValue 
-        Dim shrTempDieValue(4) As Integer
+        'Copies the values from the mshrDieValue array to the array intSortedDieValue 
+        Dim intSortedDieValue(4) As Integer
         ' Array.Copy widens each Short into the Integer array. The sort works on this copy so that
         ' mshrDieValue and mblnDieSelected keep their on-screen die order.
-        Array.Copy(mshrDieValue, shrTempDieValue, 5)
+        Array.Copy(mshrDieValue, intSortedDieValue, 5)
 
-        'Sorts shrTempDieValue in ascending order
-        Array.Sort(shrTempDieValue)
+        'Sorts intSortedDieValue in ascending order
+        Array.Sort(intSortedDieValue)
 
         'Determines if the current player got a Zonko
-        If shrTempDieValue(0) = shrTempDieValue(1) AndAlso
-            shrTempDieValue(1) = shrTempDieValue(2) AndAlso
-            shrTempDieValue(2) = shrTempDieValue(3) AndAlso
-            shrTempDieValue(3) = shrTempDieValue(4) Then
+        If intSortedDieValue(0) = intSortedDieValue(1) AndAlso
+            intSortedDieValue(1) = intSortedDieValue(2) AndAlso
+            intSortedDieValue(2) = intSortedDieValue(3) AndAlso
+            intSortedDieValue(3) = intSortedDieValue(4) Then
             mblnGotZonko = True
         Else
             mblnGotZonko = False
@@ -133,11 +133,11 @@ Partial Public Class ZonkoForm
             OnesScoreLabel.ForeColor = Color.Navy
             ' Since the copy is sorted, a smallest die other than 1 means there are no ones at
             ' all. Each one scores 1, so the count is the score. For example, 1,1,4,5,6 gives 2.
-            If shrTempDieValue(0) = 1 Then
+            If intSortedDieValue(0) = 1 Then
                 For I = 0 To 4
-                    If shrTempDieValue(I) = 1 Then shrTempRollNumber = shrTempRollNumber + 1
+                    If intSortedDieValue(I) = 1 Then intScore = intScore + 1
                 Next
-                OnesScoreLabel.Text = CStr(shrTempRollNumber)
+                OnesScoreLabel.Text = CStr(intScore)
                 OnesScoreLabel.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
             Else
                 OnesScoreLabel.Text = "0"
@@ -148,12 +148,12 @@ Partial Public Class ZonkoForm
         If TwosRadioButton.Enabled = True Then
             TwosScoreLabel.ForeColor = Color.Navy
             ' Reset here because the Ones block may have left its count in the accumulator.
-            shrTempRollNumber = 0
+            intScore = 0
             For I = 0 To 4
-                If shrTempDieValue(I) = 2 Then shrTempRollNumber = shrTempRollNumber + 2
+                If intSortedDieValue(I) = 2 Then intScore = intScore + 2
             Next
-            TwosScoreLabel.Text = CStr(shrTempRollNumber)
-            If shrTempRollNumber <> 0 Then
+            TwosScoreLabel.Text = CStr(intScore)
+            If intScore <> 0 Then
                 TwosScoreLabel.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
             Else
                 TwosScoreLabel.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular)
@@ -162,12 +162,12 @@ Partial Public Class ZonkoForm
 
         If ThreesRadioButton.Enabled = True Then
             ThreesScoreLabel.ForeColor = Color.Navy
-            shrTempRollNumber = 0
+            intScore = 0
             For I = 0 To 4
-                If shrTempDieValue(I) = 3 Then shrTempRollNumber = shrTempRollNumber + 3
+                If intSortedDieValue(I) = 3 Then intScore = intScore + 3
             Next
-            ThreesScoreLabel.Text = CStr(shrTempRollNumber)
-            If shrTempRollNumber <> 0 Then
+            ThreesScoreLabel.Text = CStr(intScore)
+            If intScore <> 0 Then
                 ThreesScoreLabel.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
             Else
                 ThreesScoreLabel.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular)
@@ -176,12 +176,12 @@ Partial Public Class ZonkoForm
 
         If FoursRadioButton.Enabled = True Then
             FoursScoreLabel.ForeColor = Color.Navy
-            shrTempRollNumber = 0
+            intScore = 0
             For I = 0 To 4
-                If shrTempDieValue(I) = 4 Then shrTempRollNumber = shrTempRollNumber + 4
+                If intSortedDieValue(I) = 4 Then intScore = intScore + 4
             Next
-            FoursScoreLabel.Text = CStr(shrTempRollNumber)
-            If shrTempRollNumber <> 0 Then
+            FoursScoreLabel.Text = CStr(intScore)
+            If intScore <> 0 Then
                 FoursScoreLabel.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
             Else
                 FoursScoreLabel.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular)
@@ -190,12 +190,12 @@ Partial Public Class ZonkoForm
 
         If FivesRadioButton.Enabled = True Then
             FivesScoreLabel.ForeColor = Color.Navy
-            shrTempRollNumber = 0
+            intScore = 0
             For I = 0 To 4
-                If shrTempDieValue(I) = 5 Then shrTempRollNumber = shrTempRollNumber + 5
+                If intSortedDieValue(I) = 5 Then intScore = intScore + 5
             Next
-            FivesScoreLabel.Text = CStr(shrTempRollNumber)
-            If shrTempRollNumber <> 0 Then
+            FivesScoreLabel.Text = CStr(intScore)
+            If intScore <> 0 Then
                 FivesScoreLabel.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
             Else
                 FivesScoreLabel.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular)
@@ -204,12 +204,12 @@ Partial Public Class ZonkoForm
 
         If SixesRadioButton.Enabled = True Then
             SixesScoreLabel.ForeColor = Color.Navy
-            shrTempRollNumber = 0
+            intScore = 0
             For I = 0 To 4
-                If shrTempDieValue(I) = 6 Then shrTempRollNumber = shrTempRollNumber + 6
+                If intSortedDieValue(I) = 6 Then intScore = intScore + 6
             Next
-            SixesScoreLabel.Text = CStr(shrTempRollNumber)
-            If shrTempRollNumber <> 0 Then
+            SixesScoreLabel.Text = CStr(intScore)
+            If intScore <> 0 Then
                 SixesScoreLabel.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
             Else
                 SixesScoreLabel.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular)
@@ -218,26 +218,26 @@ Partial Public Class ZonkoForm
 
         If ThreeKindRadioButton.Enabled = True Then
             ThreeKindScoreLabel.ForeColor = Color.Navy
-            shrTempRollNumber = 0
-            If ((shrTempDieValue(0) = shrTempDieValue(1) AndAlso
-                shrTempDieValue(1) = shrTempDieValue(2)) OrElse
-                (shrTempDieValue(1) = shrTempDieValue(2) AndAlso
-                shrTempDieValue(2) = shrTempDieValue(3)) OrElse
-                (shrTempDieValue(2) = shrTempDieValue(3) AndAlso
-                shrTempDieValue(3) = shrTempDieValue(4))) AndAlso
+            intScore = 0
+            If ((intSortedDieValue(0) = intSortedDieValue(1) AndAlso
+                intSortedDieValue(1) = intSortedDieValue(2)) OrElse
+                (intSortedDieValue(1) = intSortedDieValue(2) AndAlso
+                intSortedDieValue(2) = intSortedDieValue(3)) OrElse
+                (intSortedDieValue(2) = intSortedDieValue(3) AndAlso
+                intSortedDieValue(3) = intSortedDieValue(4))) AndAlso
                 (ZonkoRadioButton.Enabled = True OrElse
-                mstrPlayerScore(mshrCurrentPlayer, (shrTempDieValue(0) - 1)) <> "" OrElse
+                mstrPlayerScore(mshrCurrentPlayer, (intSortedDieValue(0) - 1)) <> "" OrElse
                 mblnGotZonko = False) Then
                 ' Reached when three sorted neighbours match, for example 2,2,2,5,6, which scores
                 ' the full sum of 17. A Zonko scores 0 here when the Zonko box is closed and the
                 ' box for its face is still open. The OrElse chain only reads mstrPlayerScore once
                 ' the Zonko button is disabled.
                 For I = 0 To 4
-                    shrTempRollNumber = shrTempRollNumber + shrTempDieValue(I)
+                    intScore = intScore + intSortedDieValue(I)
                 Next
             End If
-            ThreeKindScoreLabel.Text = CStr(shrTempRollNumber)
-            If shrTempRollNumber <> 0 Then
+            ThreeKindScoreLabel.Text = CStr(intScore)
+            If intScore <> 0 Then
                 ThreeKindScoreLabel.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
             Else
                 ThreeKindScoreLabel.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular)
@@ -246,22 +246,22 @@ Partial Public Class ZonkoForm
 
         If FourKindRadioButton.Enabled = True Then
             FourKindScoreLabel.ForeColor = Color.Navy
-            shrTempRollNumber = 0
-            If ((shrTempDieValue(0) = shrTempDieValue(1) AndAlso
-                shrTempDieValue(1) = shrTempDieValue(2) AndAlso
-                shrTempDieValue(2) = shrTempDieValue(3)) OrElse
-                (shrTempDieValue(1) = shrTempDieValue(2) AndAlso
-                shrTempDieValue(2) = shrTempDieValue(3) AndAlso
-                shrTempDieValue(3) = shrTempDieValue(4))) AndAlso
+            intScore = 0
+            If ((intSortedDieValue(0) = intSortedDieValue(1) AndAlso
+                intSortedDieValue(1) = intSortedDieValue(2) AndAlso
+                intSortedDieValue(2) = intSortedDieValue(3)) OrElse
+                (intSortedDieValue(1) = intSortedDieValue(2) AndAlso
+                intSortedDieValue(2) = intSortedDieValue(3) AndAlso
+                intSortedDieValue(3) = intSortedDieValue(4))) AndAlso
                 (ZonkoRadioButton.Enabled = True OrElse
-                mstrPlayerScore(mshrCurrentPlayer, (shrTempDieValue(0) - 1)) <> "" OrElse
+                mstrPlayerScore(mshrCurrentPlayer, (intSortedDieValue(0) - 1)) <> "" OrElse
                 mblnGotZonko = False) Then
                 For I = 0 To 4
-                    shrTempRollNumber = shrTempRollNumber + shrTempDieValue(I)
+                    intScore = intScore + intSortedDieValue(I)
                 Next
             End If
-            FourKindScoreLabel.Text = CStr(shrTempRollNumber)
-            If shrTempRollNumber <> 0 Then
+            FourKindScoreLabel.Text = CStr(intScore)
+            If intScore <> 0 Then
                 FourKindScoreLabel.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
             Else
                 FourKindScoreLabel.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular)
@@ -270,25 +270,25 @@ Partial Public Class ZonkoForm
 
         If FullHouseRadioButton.Enabled = True Then
             FullHouseScoreLabel.ForeColor = Color.Navy
-            shrTempRollNumber = 0
+            intScore = 0
             ' The <> tests keep five alike from passing as 3+2 or 2+3. For example, 2,2,5,5,5
             ' scores 25. A Zonko also scores 25 when the Zonko box is closed and the box for its
             ' face is already filled.
-            If (shrTempDieValue(0) = shrTempDieValue(1) AndAlso
-                shrTempDieValue(1) = shrTempDieValue(2) AndAlso
-                shrTempDieValue(3) = shrTempDieValue(4) AndAlso
-                shrTempDieValue(0) <> shrTempDieValue(3)) OrElse
-                (shrTempDieValue(0) = shrTempDieValue(1) AndAlso
-                shrTempDieValue(2) = shrTempDieValue(3) AndAlso
-                shrTempDieValue(3) = shrTempDieValue(4) AndAlso
-                shrTempDieValue(0) <> shrTempDieValue(2)) OrElse
+            If (intSortedDieValue(0) = intSortedDieValue(1) AndAlso
+                intSortedDieValue(1) = intSortedDieValue(2) AndAlso
+                intSortedDieValue(3) = intSortedDieValue(4) AndAlso
+                intSortedDieValue(0) <> intSortedDieValue(3)) OrElse
+                (intSortedDieValue(0) = intSortedDieValue(1) AndAlso
+                intSortedDieValue(2) = intSortedDieValue(3) AndAlso
+                intSortedDieValue(3) = intSortedDieValue(4) AndAlso
+                intSortedDieValue(0) <> intSortedDieValue(2)) OrElse
                 (ZonkoRadioButton.Enabled = False AndAlso
-                mstrPlayerScore(mshrCurrentPlayer, (shrTempDieValue(0) - 1)) <> "" AndAlso
+                mstrPlayerScore(mshrCurrentPlayer, (intSortedDieValue(0) - 1)) <> "" AndAlso
                 mblnGotZonko = True) Then
-                shrTempRollNumber = 25
+                intScore = 25
             End If
-            FullHouseScoreLabel.Text = CStr(shrTempRollNumber)
-            If shrTempRollNumber <> 0 Then
+            FullHouseScoreLabel.Text = CStr(intScore)
+            If intScore <> 0 Then
                 FullHouseScoreLabel.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
             Else
                 FullHouseScoreLabel.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular)
@@ -297,10 +297,10 @@ Partial Public Class ZonkoForm
 
         If ZonkoRadioButton.Enabled = True Then
             ZonkoScoreLabel.ForeColor = Color.Navy
-            shrTempRollNumber = 0
-            If mblnGotZonko = True Then shrTempRollNumber = 50
-            ZonkoScoreLabel.Text = CStr(shrTempRollNumber)
-            If shrTempRollNumber <> 0 Then
+            intScore = 0
+            If mblnGotZonko = True Then intScore = 50
+            ZonkoScoreLabel.Text = CStr(intScore)
+            If intScore <> 0 Then
                 ZonkoScoreLabel.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
             Else
                 ZonkoScoreLabel.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular)
@@ -325,67 +325,67 @@ Partial Public Class ZonkoForm
 
         If ChanceRadioButton.Enabled = True Then
             ChanceScoreLabel.ForeColor = Color.Navy
-            shrTempRollNumber = 0
+            intScore = 0
             ' Same rule as three and four of a kind: a Zonko scores 0 here while the Zonko box is
             ' closed and the box for its face is still open.
             If ZonkoRadioButton.Enabled = True OrElse
-                mstrPlayerScore(mshrCurrentPlayer, (shrTempDieValue(0) - 1)) <> "" OrElse
+                mstrPlayerScore(mshrCurrentPlayer, (intSortedDieValue(0) - 1)) <> "" OrElse
                 mblnGotZonko = False Then
                 For I = 0 To 4
-                    shrTempRollNumber = shrTempRollNumber + shrTempDieValue(I)
+                    intScore = intScore + intSortedDieValue(I)
                 Next
             End If
-            ChanceScoreLabel.Text = CStr(shrTempRollNumber)
-            If shrTempRollNumber <> 0 Then
+            ChanceScoreLabel.Text = CStr(intScore)
+            If intScore <> 0 Then
                 ChanceScoreLabel.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
             Else
                 ChanceScoreLabel.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular)
             End If
         End If
 
-        'Removes repeated values from shrTempDieValue to make it easier to check for straights
-        If shrTempDieValue(4) = shrTempDieValue(3) Then shrTempDieValue(4) = 0
+        'Removes repeated values from intSortedDieValue to make it easier to check for straights
+        If intSortedDieValue(4) = intSortedDieValue(3) Then intSortedDieValue(4) = 0
         ' This strips repeats from the sorted copy, from the top index down, shifting later values
         ' left and padding the end with 0. For example, 1,2,2,3,4 becomes 1,2,3,4,0, and 2,2,3,3,3
         ' becomes 2,3,0,0,0. The 0 padding can never continue a run because faces start at 1. All
         ' the count-based scores above must be worked out before this step.
-        If shrTempDieValue(3) = shrTempDieValue(2) Then
-            shrTempDieValue(3) = shrTempDieValue(4)
-            shrTempDieValue(4) = 0
+        If intSortedDieValue(3) = intSortedDieValue(2) Then
+            intSortedDieValue(3) = intSortedDieValue(4)
+            intSortedDieValue(4) = 0
         End If
-        If shrTempDieValue(2) = shrTempDieValue(1) Then
-            shrTempDieValue(2) = shrTempDieValue(3)
-            shrTempDieValue(3) = shrTempDieValue(4)
-            shrTempDieValue(4) = 0
+        If intSortedDieValue(2) = intSortedDieValue(1) Then
+            intSortedDieValue(2) = intSortedDieValue(3)
+            intSortedDieValue(3) = intSortedDieValue(4)
+            intSortedDieValue(4) = 0
         End If
         ' Element 0 is never overwritten, so it still holds the lowest face. The Zonko lookup in
         ' the straight checks below depends on that.
-        If shrTempDieValue(1) = shrTempDieValue(0) Then
-            shrTempDieValue(1) = shrTempDieValue(2)
-            shrTempDieValue(2) = shrTempDieValue(3)
-            shrTempDieValue(3) = shrTempDieValue(4)
-            shrTempDieValue(4) = 0
+        If intSortedDieValue(1) = intSortedDieValue(0) Then
+            intSortedDieValue(1) = intSortedDieValue(2)
+            intSortedDieValue(2) = intSortedDieValue(3)
+            intSortedDieValue(3) = intSortedDieValue(4)
+            intSortedDieValue(4) = 0
         End If
 
         If SmallStraightRadioButton.Enabled = True Then
             SmallStraightScoreLabel.ForeColor = Color.Navy
-            shrTempRollNumber = 0
+            intScore = 0
             ' Four consecutive values in positions 0 to 3 or 1 to 4 of the stripped copy. For
             ' example, 1,3,4,5,6 becomes 1,3,4,5,6 and matches 3 to 6 for 30. A Zonko gets 30
             ' under the same closed-Zonko, filled-face-box rule as the full house.
-            If (shrTempDieValue(1) = shrTempDieValue(0) + 1 AndAlso
-                shrTempDieValue(2) = shrTempDieValue(1) + 1 AndAlso
-                shrTempDieValue(3) = shrTempDieValue(2) + 1) OrElse
-                (shrTempDieValue(2) = shrTempDieValue(1) + 1 AndAlso
-                shrTempDieValue(3) = shrTempDieValue(2) + 1 AndAlso
-                shrTempDieValue(4) = shrTempDieValue(3) + 1) OrElse
+            If (intSortedDieValue(1) = intSortedDieValue(0) + 1 AndAlso
+                intSortedDieValue(2) = intSortedDieValue(1) + 1 AndAlso
+                intSortedDieValue(3) = intSortedDieValue(2) + 1) OrElse
+                (intSortedDieValue(2) = intSortedDieValue(1) + 1 AndAlso
+                intSortedDieValue(3) = intSortedDieValue(2) + 1 AndAlso
+                intSortedDieValue(4) = intSortedDieValue(3) + 1) OrElse
                 (ZonkoRadioButton.Enabled = False AndAlso
-                mstrPlayerScore(mshrCurrentPlayer, (shrTempDieValue(0) - 1)) <> "" AndAlso
+                mstrPlayerScore(mshrCurrentPlayer, (intSortedDieValue(0) - 1)) <> "" AndAlso
                 mblnGotZonko = True) Then
-                shrTempRollNumber = 30
+                intScore = 30
             End If
-            SmallStraightScoreLabel.Text = CStr(shrTempRollNumber)
-            If shrTempRollNumber <> 0 Then
+            SmallStraightScoreLabel.Text = CStr(intScore)
+            If intScore <> 0 Then
                 SmallStraightScoreLabel.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
             Else
                 SmallStraightScoreLabel.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular)
@@ -394,20 +394,20 @@ Partial Public Class ZonkoForm
 
         If LargeStraightRadioButton.Enabled = True Then
             LargeStraightScoreLabel.ForeColor = Color.Navy
-            shrTempRollNumber = 0
+            intScore = 0
             ' All five values must be consecutive after stripping, so any repeat leaves a 0 at the
             ' end and fails. For example, 2,3,4,5,6 scores 40.
-            If (shrTempDieValue(1) = shrTempDieValue(0) + 1 AndAlso
-                shrTempDieValue(2) = shrTempDieValue(1) + 1 AndAlso
-                shrTempDieValue(3) = shrTempDieValue(2) + 1 AndAlso
-                shrTempDieValue(4) = shrTempDieValue(3) + 1) OrElse
+            If (intSortedDieValue(1) = intSortedDieValue(0) + 1 AndAlso
+                intSortedDieValue(2) = intSortedDieValue(1) + 1 AndAlso
+                intSortedDieValue(3) = intSortedDieValue(2) + 1 AndAlso
+                intSortedDieValue(4) = intSortedDieValue(3) + 1) OrElse
                 (ZonkoRadioButton.Enabled = False AndAlso
-                mstrPlayerScore(mshrCurrentPlayer, (shrTempDieValue(0) - 1)) <> "" AndAlso
+                mstrPlayerScore(mshrCurrentPlayer, (intSortedDieValue(0) - 1)) <> "" AndAlso
                 mblnGotZonko = True) Then
-                shrTempRollNumber = 40
+                intScore = 40
             End If
-            LargeStraightScoreLabel.Text = CStr(shrTempRollNumber)
-            If shrTempRollNumber <> 0 Then
+            LargeStraightScoreLabel.Text = CStr(intScore)
+            If intScore <> 0 Then
                 LargeStraightScoreLabel.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
             Else
                 LargeStraightScoreLabel.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular)

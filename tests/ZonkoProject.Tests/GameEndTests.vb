@@ -46,7 +46,7 @@ Public Class GameEndTests
             Assert.Equal(0S, Field(Of Short)(frm, "mshrTurnNumber"))
 
             Roll(frm)
-            Click(frm, "Labels", Ctl(Of Label)(frm, "ChanceLabel"))
+            Click(frm, "Label_Click", Ctl(Of Label)(frm, "ChanceLabel"))
             Click(frm, "NextButton_Click", Nothing)
             Assert.Equal("Bob", Ctl(Of Label)(frm, "PlayerNameLabel").Text)
         End Using
