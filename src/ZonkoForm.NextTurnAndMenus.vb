@@ -98,8 +98,7 @@ Partial Public Class ZonkoForm
       MessageBoxDefaultButton.Button1)
     End If
 
-    ' 6 is the value of DialogResult.Yes.
-    If intResponse = 6 Then   'restart game
+    If intResponse = DialogResult.Yes Then   'restart game
      'clear the array
      For intPlayerCount = 0 To 9     '0 to 9 is the range for shrNumberOfPlayers
       For intCount = 0 To 15
@@ -342,7 +341,7 @@ Partial Public Class ZonkoForm
    MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
   ' CreateText makes an empty file, or empties an existing one, so all stored top scores are
   ' dropped.
-  If intResponse = 6 Then
+  If intResponse = DialogResult.Yes Then
    Dim swFile As System.IO.StreamWriter = System.IO.File.CreateText(Application.StartupPath & "\topscores.dat")  'open a file to store it in
    swFile.Close()
   End If
