@@ -29,7 +29,6 @@ Public Class TopScoreForm
         ' position as text. Nothing, which VB treats as equal to "", means the player did not
         ' place. There is room for ten players only.
         Dim strNames(9), strScores(9), strPlayerTopScore(9) As String
-        Dim blnWritten(9) As Boolean
 
         '----------------------------------------------------------------------
         'Open file if it exists. If it does not then create it.
